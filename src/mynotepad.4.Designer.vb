@@ -1,0 +1,4 @@
+Partial Class mynotepad
+    Inherits System.Windows.Forms.Form
+
+End Class
