@@ -337,8 +337,6 @@ Partial Class mynotepad
         '
         'TopMostToolStripMenuItem
         '
-        Me.TopMostToolStripMenuItem.Checked = True
-        Me.TopMostToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Indeterminate
         Me.TopMostToolStripMenuItem.Name = "TopMostToolStripMenuItem"
         Me.TopMostToolStripMenuItem.Size = New System.Drawing.Size(219, 22)
         Me.TopMostToolStripMenuItem.Text = "Top Most"
@@ -346,7 +344,6 @@ Partial Class mynotepad
         'ShowFilePathInStatusBarToolStripMenuItem
         '
         Me.ShowFilePathInStatusBarToolStripMenuItem.Checked = True
-        Me.ShowFilePathInStatusBarToolStripMenuItem.CheckOnClick = True
         Me.ShowFilePathInStatusBarToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
         Me.ShowFilePathInStatusBarToolStripMenuItem.Name = "ShowFilePathInStatusBarToolStripMenuItem"
         Me.ShowFilePathInStatusBarToolStripMenuItem.Size = New System.Drawing.Size(219, 22)

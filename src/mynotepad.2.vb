@@ -226,10 +226,9 @@ Partial Public Class mynotepad
     ''' </summary>
     Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Dim LineCount As Integer
-        ' This is the number of characters from the start of the caret's line to the end of the
-        ' whole text. For "ab", a line break and "cd", with the caret on the second line, it is 5
-        ' minus 3, which is 2.
-        LineCount = TextBox1.TextLength - TextBox1.GetFirstCharIndexOfCurrentLine
+        ' This is the number of characters from the start of the caret's line to the caret. For
+        ' "ab", a line break and "cd", with the caret after the "c", it is 4 minus 3, which is 1.
+        LineCount = TextBox1.SelectionStart - TextBox1.GetFirstCharIndexOfCurrentLine
         ' Lines is empty for empty text, so a blank document shows "Ln: 0".
         line.Text = ("Ln: " & TextBox1.Lines.Length)
         column.Text = ("Col: " & LineCount)

@@ -21,8 +21,6 @@ Partial Class mynotepad
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal Command As String, ByVal ReturnString As String, ByVal ReturnLength As Long, ByVal hWnd As Long) As Long
-
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnew As System.Windows.Forms.ToolStripMenuItem

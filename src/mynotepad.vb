@@ -182,6 +182,8 @@ Partial Public Class mynotepad
                 Me.Close()
 
             ElseIf result = MsgBoxResult.No Then
+                ' The text becomes the baseline, so the FormClosing handler does not ask again.
+                My.Settings.laststring = TextBox1.Text
                 Me.Close()
             ElseIf result = MsgBoxResult.Cancel Then
 
@@ -233,6 +235,19 @@ Partial Public Class mynotepad
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
             PrintDocument1.Print()
         End If
+    End Sub
+
+    'Each page takes the text that fits within its margins, in the editor's font, and the rest goes
+    'on the next page.
+    Private PrintedChars As Integer
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim chars, lines As Integer
+        Dim layout As New StringFormat(StringFormatFlags.LineLimit)
+        e.Graphics.MeasureString(TextBox1.Text.Substring(PrintedChars), TextBox1.Font, e.MarginBounds.Size, layout, chars, lines)
+        e.Graphics.DrawString(TextBox1.Text.Substring(PrintedChars, chars), TextBox1.Font, Brushes.Black, e.MarginBounds, layout)
+        PrintedChars = PrintedChars + chars
+        e.HasMorePages = PrintedChars < TextBox1.TextLength
+        If Not e.HasMorePages Then PrintedChars = 0
     End Sub
 
     'Page Setup 

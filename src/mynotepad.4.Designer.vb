@@ -1,4 +1,0 @@
-Partial Class mynotepad
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,0 +1,10 @@
+/* Stand-in for Windows' winmm.dll, built as a file named winmm.dll beside the exe, where Mono
+   loads it. The CD/DVD drive is a device: each MCI command is written to standard error and
+   reported as done (0). */
+#include <stdio.h>
+
+long long mciSendStringA(const char *command, char *returnString, long long returnLength, long long hwnd)
+{
+    fprintf(stderr, "mciSendString: %s\n", command);
+    return 0;
+}
