@@ -15,10 +15,11 @@ Public Class Find
             Pound = Pound Or RichTextBoxFinds.WholeWord
         End If
 
-        ' Find returns -1 when nothing matches at or after PlaceHolder. On a match it selects the
-        ' text, which Replace relies on.
+        ' Find returns -1 when nothing matches at or after PlaceHolder. A match is selected, which
+        ' Replace relies on (Mono's Find does not select it itself).
         Dim Found As Integer = mynotepad.TextBox1.Find(tb1.Text, PlaceHolder, Pound)
         mynotepad.Focus()
+        If Found >= 0 Then mynotepad.TextBox1.Select(Found, tb1.Text.Length)
         If Found < 0 Then
             If MessageBox.Show("There is no more occurances of " & _
                                tb1.Text & vbCrLf & "Start at begining?", _
@@ -75,7 +76,8 @@ Public Class Find
             If Found < 0 Then
                 Exit Sub
             End If
-            ' Find has just selected the match, so this overwrites exactly that text.
+            ' The match is selected, so this overwrites exactly that text.
+            mynotepad.TextBox1.Select(Found, tb1.Text.Length)
             mynotepad.TextBox1.SelectedText = tb2.Text
             mynotepad.Focus()
             PlaceHolder = mynotepad.TextBox1.SelectionStart + 1

@@ -213,11 +213,11 @@ Partial Public Class mynotepad
     End Sub
 
     ''' <summary>
-    ''' The link text is handed to the shell, which opens it with whatever program is registered for
-    ''' it.
+    ''' The link text is handed to xdg-open, which opens it with whatever program is registered for
+    ''' it (Mono's shell execute of the link itself does not reach it).
     ''' </summary>
     Private Sub TextBox1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles TextBox1.LinkClicked
-        Process.Start(e.LinkText)
+        Process.Start("xdg-open", e.LinkText)
     End Sub
 
     ''' <summary>

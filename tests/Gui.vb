@@ -47,7 +47,7 @@ Friend Module Gui
                     Assert.Empty(Answers)
                 Catch ex As Exception
                     failure = ex
-                    Console.WriteLine("DEBUG shown=" & String.Join("|", Shown) & " unexpected=" & String.Join("|", Unexpected))
+                    Console.WriteLine("Windows answered: " & String.Join(" | ", Shown) & "; unexpected: " & String.Join(" | ", Unexpected))
                 Finally
                     poll.Stop()
                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -66,10 +66,10 @@ Friend Module Gui
     End Sub
 
     Private Sub Poll_Tick(ByVal sender As Object, ByVal e As EventArgs)
-        Handled.RemoveAll(Function(f) Not f.Visible)
         Dim window As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal And f.Visible And Not Handled.Contains(f))
         If window Is Nothing Then Exit Sub
         Handled.Add(window)
+        AddHandler window.VisibleChanged, Sub() Handled.Remove(window)
         Shown.Add(window.Text)
         If Answers.Count = 0 Then
             Unexpected.Add(window.Text)
