@@ -80,7 +80,7 @@ Public Class Find
             mynotepad.TextBox1.Select(Found, tb1.Text.Length)
             mynotepad.TextBox1.SelectedText = tb2.Text
             mynotepad.Focus()
-            PlaceHolder = mynotepad.TextBox1.SelectionStart + 1
+            PlaceHolder = mynotepad.TextBox1.SelectionStart
             mynotepad.Focus()
         End While
     End Sub

@@ -41,7 +41,7 @@ Partial Public Class mynotepad
     End Sub
 
     Private Sub ToolStripButton7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
-        TextBox1.Paste()
+        TextBox1.Paste(DataFormats.GetFormat(DataFormats.Text))
     End Sub
 
     Private Sub ToolStripButton8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
@@ -259,7 +259,7 @@ Partial Public Class mynotepad
     End Sub
 
     Private Sub PasteToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
-        TextBox1.Paste()
+        TextBox1.Paste(DataFormats.GetFormat(DataFormats.Text))
     End Sub
 
     ''' <summary>

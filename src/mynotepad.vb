@@ -238,16 +238,30 @@ Partial Public Class mynotepad
     End Sub
 
     'Each page takes the text that fits within its margins, in the editor's font, and the rest goes
-    'on the next page.
-    Private PrintedChars As Integer
+    'on the next page. With Some Pages chosen, the pages before From are laid out but not drawn, and
+    'printing stops after To.
+    Private PrintedChars, PrintedPages As Integer
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim chars, lines As Integer
         Dim layout As New StringFormat(StringFormatFlags.LineLimit)
-        e.Graphics.MeasureString(TextBox1.Text.Substring(PrintedChars), TextBox1.Font, e.MarginBounds.Size, layout, chars, lines)
-        e.Graphics.DrawString(TextBox1.Text.Substring(PrintedChars, chars), TextBox1.Font, Brushes.Black, e.MarginBounds, layout)
-        PrintedChars = PrintedChars + chars
-        e.HasMorePages = PrintedChars < TextBox1.TextLength
-        If Not e.HasMorePages Then PrintedChars = 0
+        Dim all As Boolean = PrintDocument1.PrinterSettings.PrintRange <> Printing.PrintRange.SomePages
+        ' The page is measured in points, the unit that Mono draws printed text in whatever the page
+        ' unit is; the margins are in hundredths of an inch.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim margins As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+        Do
+            PrintedPages = PrintedPages + 1
+            e.Graphics.MeasureString(TextBox1.Text.Substring(PrintedChars), TextBox1.Font, margins.Size, layout, chars, lines)
+            If all Or PrintedPages >= PrintDocument1.PrinterSettings.FromPage Then
+                e.Graphics.DrawString(TextBox1.Text.Substring(PrintedChars, chars), TextBox1.Font, Brushes.Black, margins, layout)
+            End If
+            PrintedChars = PrintedChars + chars
+        Loop Until all Or PrintedPages >= PrintDocument1.PrinterSettings.FromPage Or PrintedChars >= TextBox1.TextLength
+        e.HasMorePages = PrintedChars < TextBox1.TextLength And (all Or PrintedPages < PrintDocument1.PrinterSettings.ToPage)
+        If Not e.HasMorePages Then
+            PrintedChars = 0
+            PrintedPages = 0
+        End If
     End Sub
 
     'Page Setup 
@@ -275,7 +289,7 @@ Partial Public Class mynotepad
 
     'Paste Task
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
-        TextBox1.Paste()
+        TextBox1.Paste(DataFormats.GetFormat(DataFormats.Text))
     End Sub
 
     'Delete Task
@@ -304,8 +318,10 @@ Partial Public Class mynotepad
         ' time.
         FontDialog1.ShowDialog()
         FontDialog1.AllowSimulations = True
-        TextBox1.Font = FontDialog1.Font
-        My.Settings.myfonts = FontDialog1.Font
+        ' The text box and the setting keep a copy, since Mono's dialog disposes the font it handed
+        ' out once another is chosen.
+        TextBox1.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
+        My.Settings.myfonts = TextBox1.Font
         My.Settings.Save()
     End Sub
 

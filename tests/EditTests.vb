@@ -23,6 +23,12 @@ Public Class EditTests
                 box.Select(4, 0)
                 Notepad.ToolStripButton7.PerformClick()
                 Assert.Equal("one two", box.Text)
+                box.Text = "ab cd" & vbLf & "ef gh"
+                Notepad.SelectAllToolStripMenuItem.PerformClick()
+                Notepad.CopyToolStripMenuItem.PerformClick()
+                box.Select(2, 0)
+                Notepad.PasteToolStripMenuItem1.PerformClick()
+                Assert.Equal("abab cd" & vbLf & "ef gh cd" & vbLf & "ef gh", box.Text)
             End Sub)
     End Sub
 

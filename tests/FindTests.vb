@@ -41,6 +41,16 @@ Public Class FindTests
                 find.tb2.Text = "cow"
                 find.repall.PerformClick()
                 Assert.Equal("dog and cow and cow", Notepad.TextBox1.Text)
+                Notepad.TextBox1.Text = "betabeta beta"
+                find.tb1.Text = "beta"
+                find.tb2.Text = "b"
+                find.repall.PerformClick()
+                Assert.Equal("bb b", Notepad.TextBox1.Text)
+                Notepad.TextBox1.Text = "aXa"
+                find.tb1.Text = "a"
+                find.tb2.Text = "aa"
+                find.repall.PerformClick()
+                Assert.Equal("aaXaa", Notepad.TextBox1.Text)
             End Sub)
     End Sub
 End Class

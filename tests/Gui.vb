@@ -109,11 +109,12 @@ Friend Module Gui
 
     ' Starts the program as My.Application does: the default instance of mynotepad is shown. The
     ' test host's own command line is what Command() returns here, which the program reports as a
-    ' file it cannot read.
+    ' file it cannot read. It returns once the window manager has given the window focus, so that
+    ' keys sent after it reach the window.
     Sub Start()
         Answer("OK")
         Notepad.Show()
-        Application.DoEvents()
+        WaitFor(Function() Form.ActiveForm Is Notepad)
     End Sub
 
     ' Runs a command of the machine and returns what it printed.

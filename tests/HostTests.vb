@@ -1,24 +1,41 @@
 Imports System.Runtime.InteropServices
 
 Public Class HostTests
+    ' Prints through the Print dialog, answered by the action, and returns the text of each page
+    ' of the PDF that the printer writes.
+    Private Function PrintedPages(ByVal dialog As Action(Of Form)) As String()
+        Dim printed As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim since As Date = Now
+        Dim pdf As String = Nothing
+        Answer(dialog)
+        Notepad.Mprint.PerformClick()
+        WaitFor(Function()
+                    pdf = If(IO.Directory.Exists(printed), IO.Directory.GetFiles(printed).FirstOrDefault(Function(f) IO.File.GetLastWriteTime(f) > since AndAlso IO.File.ReadAllText(f).Contains("%%EOF")), Nothing)
+                    Return pdf IsNot Nothing
+                End Function)
+        Return Shell("pdftotext """ & pdf & """ -").Split(ChrW(12)).Select(Function(page) page.Trim()).Where(Function(page) page <> "").ToArray()
+    End Function
+
     <Fact>
-    Public Sub PageSetupOpensAndATwoPageTextPrintsTwoPages()
+    Public Sub PageSetupOpensAndEveryLinePrintsOnTheChosenPages()
         Run(Sub()
-                Dim printed As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
                 Start()
                 Answer("OK")
                 Notepad.PageSetupToolStripMenuItem1.PerformClick()
                 Assert.Equal("Page Setup", Shown.Last())
-                Notepad.TextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 80).Select(Function(n) "Line " & n))
-                Dim since As Date = Now.AddSeconds(-1)
-                Dim pdf As String = Nothing
-                Answer("OK")
-                Notepad.Mprint.PerformClick()
-                WaitFor(Function()
-                            pdf = If(IO.Directory.Exists(printed), IO.Directory.GetFiles(printed).FirstOrDefault(Function(f) IO.File.GetLastWriteTime(f) > since AndAlso IO.File.ReadAllText(f).Contains("%%EOF")), Nothing)
-                            Return pdf IsNot Nothing
-                        End Function)
-                Assert.Equal(2, Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(pdf), "/Type\s*/Page[^s]").Count)
+                Dim lines As String() = Enumerable.Range(1, 150).Select(Function(n) "line " & n).ToArray()
+                Notepad.TextBox1.Text = String.Join(vbLf, lines)
+                Dim pages As String() = PrintedPages(Sub(f) Press(f, "OK"))
+                Assert.Equal(lines, String.Join(vbLf, pages).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
+                Dim chosen As String() = PrintedPages(Sub(f)
+                                                          Dim range As GroupBox = f.Controls.OfType(Of GroupBox)().First(Function(g) g.Text = "Print range")
+                                                          range.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "Pa&ges").Checked = True
+                                                          For Each page As TextBox In range.Controls.OfType(Of TextBox)()
+                                                              page.Text = "2"
+                                                          Next
+                                                          Press(f, "OK")
+                                                      End Sub)
+                Assert.Equal({pages(1)}, chosen)
             End Sub)
     End Sub
 

@@ -14,13 +14,17 @@ Public Class ViewTests
     Public Sub FontIsRemembered()
         Run(Sub()
                 Start()
-                Answer(Sub(f)
-                           f.Controls.OfType(Of ListBox)().First(Function(sizes) sizes.Items.Contains("14")).SelectedItem = "14"
-                           Press(f, "OK")
-                       End Sub)
-                Notepad.ToolStripButton10.PerformClick()
-                Assert.Equal(14, Notepad.TextBox1.Font.Size)
-                Assert.Equal(14, Settings.myfonts.Size)
+                For Each size As String In {"14", "20", "16"}
+                    Answer(Sub(f)
+                               f.Controls.OfType(Of ListBox)().First(Function(sizes) sizes.Items.Contains(size)).SelectedItem = size
+                               Press(f, "OK")
+                               ' The font in use outlives the dialog's choice of another.
+                               Notepad.TextBox1.Font.GetHeight()
+                           End Sub)
+                    Notepad.ToolStripButton10.PerformClick()
+                Next
+                Assert.Equal(16, Notepad.TextBox1.Font.Size)
+                Assert.Equal(16, Settings.myfonts.Size)
             End Sub)
     End Sub
 
