@@ -3,7 +3,7 @@ Imports System.Runtime.InteropServices
 Public Class HostTests
     ' Prints through the Print dialog, answered by the action, and returns the text of each page
     ' of the PDF that the printer writes.
-    Private Function PrintedPages(ByVal dialog As Action(Of Form)) As String()
+    Private Function PagesPrinted(ByVal dialog As Action(Of Form)) As String()
         Dim printed As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim since As Date = Now
         Dim pdf As String = Nothing
@@ -25,9 +25,9 @@ Public Class HostTests
                 Assert.Equal("Page Setup", Shown.Last())
                 Dim lines As String() = Enumerable.Range(1, 150).Select(Function(n) "line " & n).ToArray()
                 Notepad.TextBox1.Text = String.Join(vbLf, lines)
-                Dim pages As String() = PrintedPages(Sub(f) Press(f, "OK"))
+                Dim pages As String() = PagesPrinted(Sub(f) Press(f, "OK"))
                 Assert.Equal(lines, String.Join(vbLf, pages).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
-                Dim chosen As String() = PrintedPages(Sub(f)
+                Dim chosen As String() = PagesPrinted(Sub(f)
                                                           Dim range As GroupBox = f.Controls.OfType(Of GroupBox)().First(Function(g) g.Text = "Print range")
                                                           range.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "Pa&ges").Checked = True
                                                           For Each page As TextBox In range.Controls.OfType(Of TextBox)()
