@@ -243,6 +243,7 @@ Partial Public Class mynotepad
     Private PrintedChars, PrintedPages As Integer
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim chars, lines As Integer
+        Dim drawn As Boolean
         Dim layout As New StringFormat(StringFormatFlags.LineLimit)
         Dim all As Boolean = PrintDocument1.PrinterSettings.PrintRange <> Printing.PrintRange.SomePages
         ' The page is measured in points, the unit that Mono draws printed text in whatever the page
@@ -252,11 +253,12 @@ Partial Public Class mynotepad
         Do
             PrintedPages = PrintedPages + 1
             e.Graphics.MeasureString(TextBox1.Text.Substring(PrintedChars), TextBox1.Font, margins.Size, layout, chars, lines)
-            If all Or PrintedPages >= PrintDocument1.PrinterSettings.FromPage Then
+            drawn = all Or PrintedPages >= PrintDocument1.PrinterSettings.FromPage
+            If drawn Then
                 e.Graphics.DrawString(TextBox1.Text.Substring(PrintedChars, chars), TextBox1.Font, Brushes.Black, margins, layout)
             End If
             PrintedChars = PrintedChars + chars
-        Loop Until all Or PrintedPages >= PrintDocument1.PrinterSettings.FromPage Or PrintedChars >= TextBox1.TextLength
+        Loop Until drawn Or PrintedChars >= TextBox1.TextLength
         e.HasMorePages = PrintedChars < TextBox1.TextLength And (all Or PrintedPages < PrintDocument1.PrinterSettings.ToPage)
         If Not e.HasMorePages Then
             PrintedChars = 0
