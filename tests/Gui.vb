@@ -33,26 +33,30 @@ Friend Module Gui
         Dim failure As Exception = Nothing
         Dim thread As New Thread(
             Sub()
-                Dim poll As New System.Windows.Forms.Timer With {.Interval = 100}
-                AddHandler poll.Tick, AddressOf Poll_Tick
-                AddHandler Application.ThreadException, Sub(s, e) Unexpected.Add(e.Exception.ToString())
-                Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
-                For Each setting As Configuration.SettingsProperty In Settings.Properties
-                    Settings(setting.Name) = ComponentModel.TypeDescriptor.GetConverter(setting.PropertyType).ConvertFromInvariantString(setting.DefaultValue)
-                Next
-                poll.Start()
+                ' Everything that needs the display runs inside the Try, so that a run without one fails.
                 Try
-                    test()
-                    Assert.Empty(Unexpected)
-                    Assert.Empty(Answers)
+                    Dim poll As New System.Windows.Forms.Timer With {.Interval = 100}
+                    AddHandler poll.Tick, AddressOf Poll_Tick
+                    AddHandler Application.ThreadException, Sub(s, e) Unexpected.Add(e.Exception.ToString())
+                    Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+                    For Each setting As Configuration.SettingsProperty In Settings.Properties
+                        Settings(setting.Name) = ComponentModel.TypeDescriptor.GetConverter(setting.PropertyType).ConvertFromInvariantString(setting.DefaultValue)
+                    Next
+                    poll.Start()
+                    Try
+                        test()
+                        Assert.Empty(Unexpected)
+                        Assert.Empty(Answers)
+                    Finally
+                        poll.Stop()
+                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                            f.Dispose()
+                        Next
+                    End Try
                 Catch ex As Exception
                     failure = ex
                     Console.WriteLine("Windows answered: " & String.Join(" | ", Shown) & "; unexpected: " & String.Join(" | ", Unexpected))
                 Finally
-                    poll.Stop()
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        f.Dispose()
-                    Next
                     Answers.Clear()
                     Handled.Clear()
                     Shown.Clear()
