@@ -12,6 +12,10 @@ Partial Class mynotepad
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                ' Mono's NotifyIcon does not join the components container, so it is disposed here.
+                ' Undisposed, it stays in the tray, and at exit its finalizer hangs the program or ends
+                ' it with an error.
+                Systemtrayicons.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

@@ -45,10 +45,6 @@ Partial Public Class mynotepad
         My.Settings.laststring = ""
         My.Settings.mysize = Me.Size
         My.Settings.Save()
-        ' Mono's NotifyIcon does not join the components container, so the form's Dispose misses it.
-        ' Undisposed, it stays in the tray, and at exit its finalizer hangs the program or ends it
-        ' with an error.
-        Systemtrayicons.Dispose()
 
     End Sub
 
