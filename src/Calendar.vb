@@ -1,10 +1,10 @@
 Public Class Calendar
 
-    'The note of a date lives in the file that mynotepad's Load looks for: the month and day
-    'joined with no separator, e.g. March 5 gives "35.txt", in the working directory.
+    'The note of a date lives in the file that mynotepad's Load looks for: the month and the
+    'two-digit day, e.g. March 5 gives "305.txt", in the working directory.
     Private Function NoteFile() As String
         Dim day As DateTime = MonthCalendar1.SelectionRange.Start
-        Return day.Month.ToString + day.Day.ToString + ".txt"
+        Return day.Month.ToString + day.Day.ToString("00") + ".txt"
     End Function
 
     'Choosing a date shows its note, empty where there is none

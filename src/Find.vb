@@ -49,8 +49,9 @@ Public Class Find
     Private Sub fndnxt_Click(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) _
                                 Handles fndnxt.Click
-        ' Starting one past the current selection keeps Find from returning the same match again.
-        PlaceHolder = mynotepad.TextBox1.SelectionStart + 1
+        ' Starting one past the current selection keeps Find from returning the same match again;
+        ' with the caret at the end of the text the search starts there.
+        PlaceHolder = Math.Min(mynotepad.TextBox1.SelectionStart + 1, mynotepad.TextBox1.TextLength)
         fnd.PerformClick()
     End Sub
 

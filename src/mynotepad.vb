@@ -17,13 +17,17 @@ Partial Public Class mynotepad
             If result = MsgBoxResult.Yes Then
                 'A tag to save the file
                 Msave_Click(sender, e)
-                TextBox1.Clear()
-                ' An empty baseline matches the cleared box, so closing straight after this counts
-                ' as having no changes.
-                My.Settings.laststring = ""
-                path.Text = ""
-                Me.Text = "Advance Notepad"
-                Me.Refresh()
+                ' A save that was cancelled or failed leaves the text unlike its baseline, and the
+                ' text is kept.
+                If TextBox1.Text = My.Settings.laststring Then
+                    TextBox1.Clear()
+                    ' An empty baseline matches the cleared box, so closing straight after this
+                    ' counts as having no changes.
+                    My.Settings.laststring = ""
+                    path.Text = ""
+                    Me.Text = "Advance Notepad"
+                    Me.Refresh()
+                End If
 
             ElseIf result = MsgBoxResult.No Then
                 TextBox1.Clear()
@@ -62,10 +66,13 @@ Partial Public Class mynotepad
                 'A tag to save the file
                 e.Cancel = True
                 Msave_Click(sender, e)
-                My.Settings.laststring = ""
-                My.Settings.Save()
-                e.Cancel = False
-                Me.Close()
+                ' The window closes only when the save worked; a cancelled or failed save leaves the
+                ' text unlike its baseline and keeps the window open.
+                If TextBox1.Text = My.Settings.laststring Then
+                    My.Settings.laststring = ""
+                    My.Settings.Save()
+                    e.Cancel = False
+                End If
             ElseIf result = MsgBoxResult.No Then
                 ' No lets the window close and drops the changes.
                 e.Cancel = False
@@ -101,10 +108,10 @@ Partial Public Class mynotepad
         TextBox1.BackColor = My.Settings.backcolor
         path.Visible = True
 
-        ' The note file name joins the month and day of the calendar's selected date with no
-        ' separator, e.g. March 5 gives "35.txt", looked up relative to the working directory.
+        ' The note file name joins the month and the two-digit day of the calendar's selected date,
+        ' e.g. March 5 gives "305.txt", looked up relative to the working directory.
         Dim hah As DateTime = Calendar.MonthCalendar1.SelectionRange.Start
-        Dim read As String = hah.Month.ToString + Calendar.MonthCalendar1.SelectionRange.Start.Day.ToString
+        Dim read As String = hah.Month.ToString + Calendar.MonthCalendar1.SelectionRange.Start.Day.ToString("00")
         ' The notes calendar opens at startup only when a note file exists for the selected date.
         If Date.Today = Calendar.MonthCalendar1.TodayDate And File.Exists(read + ".txt") Then
             Calendar.ShowDialog()
@@ -316,15 +323,16 @@ Partial Public Class mynotepad
     'Format Menu
     'Font Setting
     Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontDialog1.Apply, FontToolStripMenuItem.Click
-        ' The dialog's Apply button also runs this handler, so the font is applied and stored each
-        ' time.
-        FontDialog1.ShowDialog()
-        FontDialog1.AllowSimulations = True
-        ' The text box and the setting keep a copy, since Mono's dialog disposes the font it handed
-        ' out once another is chosen.
-        TextBox1.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
-        My.Settings.myfonts = TextBox1.Font
-        My.Settings.Save()
+        ' The dialog's Apply button also runs this handler. OK applies and stores the font; Cancel
+        ' keeps the font in use.
+        If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            FontDialog1.AllowSimulations = True
+            ' The text box and the setting keep a copy, since Mono's dialog disposes the font it
+            ' handed out once another is chosen.
+            TextBox1.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
+            My.Settings.myfonts = TextBox1.Font
+            My.Settings.Save()
+        End If
     End Sub
 
     'Status bar
@@ -407,18 +415,22 @@ Partial Public Class mynotepad
 
     'Font Colour
     Private Sub FontColourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontColourToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        TextBox1.ForeColor = ColorDialog1.Color
-        My.Settings.forecolor = ColorDialog1.Color
-        My.Settings.Save()
+        ' Cancel keeps the colour in use.
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TextBox1.ForeColor = ColorDialog1.Color
+            My.Settings.forecolor = ColorDialog1.Color
+            My.Settings.Save()
+        End If
     End Sub
 
     'Back Colour
     Private Sub BackColourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackColourToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        TextBox1.BackColor = ColorDialog1.Color
-        My.Settings.backcolor = ColorDialog1.Color
-        My.Settings.Save()
+        ' Cancel keeps the colour in use.
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TextBox1.BackColor = ColorDialog1.Color
+            My.Settings.backcolor = ColorDialog1.Color
+            My.Settings.Save()
+        End If
     End Sub
 
     'Run Calender Option

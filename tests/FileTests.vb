@@ -27,6 +27,10 @@ Public Class FileTests
                 Notepad.Mnew.PerformClick()
                 Assert.Equal("keep me", Notepad.TextBox1.Text)
                 Answer("Yes")
+                Answer("Cancel")
+                Notepad.Mnew.PerformClick()
+                Assert.Equal("keep me", Notepad.TextBox1.Text)
+                Answer("Yes")
                 AnswerFile(file, "Save")
                 Notepad.ToolStripButton1.PerformClick()
                 Assert.Equal("keep me", IO.File.ReadAllText(file))
@@ -38,7 +42,7 @@ Public Class FileTests
                 Notepad.Mnew.PerformClick()
                 Assert.Equal("", Notepad.TextBox1.Text)
                 Notepad.Mnew.PerformClick()
-                Assert.Equal(5, Shown.Count)
+                Assert.Equal(7, Shown.Count)
             End Sub)
     End Sub
 
@@ -102,6 +106,10 @@ Public Class FileTests
                 Start()
                 Notepad.Size = New Size(640, 480)
                 Notepad.TextBox1.Text = "save on close"
+                Answer("Yes")
+                Answer("Cancel")
+                Notepad.Close()
+                Assert.True(Notepad.Visible)
                 Answer("Yes")
                 AnswerFile(file, "Save")
                 Notepad.Close()

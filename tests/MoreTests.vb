@@ -21,7 +21,7 @@ Public Class MoreTests
     <Fact>
     Public Sub CalendarKeepsANoteForEachDate()
         Run(Sub()
-                IO.File.WriteAllText("35.txt", "spring cleaning")
+                IO.File.WriteAllText("305.txt", "spring cleaning")
                 Start()
                 Dim notes As New List(Of String)
                 Answer(Sub(f)

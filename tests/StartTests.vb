@@ -11,7 +11,7 @@ Public Class StartTests
                 first.Size = New Size(600, 400)
                 first.Close()
                 WaitFor(Function() first.IsDisposed)
-                IO.File.WriteAllText(Today.Month.ToString & Today.Day.ToString & ".txt", "dentist")
+                IO.File.WriteAllText(Today.Month.ToString & Today.Day.ToString("00") & ".txt", "dentist")
                 Dim note As String = Nothing
                 Answer(Sub(f)
                            note = Forms.Calendar.TextBox1.Text

@@ -13,7 +13,11 @@ Public Class ViewTests
     <Fact>
     Public Sub FontIsRemembered()
         Run(Sub()
+                Settings.myfonts = New Font("Verdana", 12)
                 Start()
+                Answer("Cancel")
+                Notepad.FontToolStripMenuItem.PerformClick()
+                Assert.Equal(12, Settings.myfonts.Size)
                 For Each size As String In {"14", "20", "16"}
                     Answer(Sub(f)
                                f.Controls.OfType(Of ListBox)().First(Function(sizes) sizes.Items.Contains(size)).SelectedItem = size
@@ -31,6 +35,7 @@ Public Class ViewTests
     <Fact>
     Public Sub ZoomStepsLimitsAndDefault()
         Run(Sub()
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
                 Start()
                 Dim box As RichTextBox = Notepad.TextBox1
                 Notepad.ZoomInToolStripMenuItem.PerformClick()
@@ -115,10 +120,16 @@ Public Class ViewTests
                 Answer(Sub(f) TypeColour(f, "255"))
                 Notepad.FontColourToolStripMenuItem.PerformClick()
                 Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), Settings.forecolor.ToArgb())
+                Answer("Cancel")
+                Notepad.BackColourToolStripMenuItem.PerformClick()
+                Assert.Equal(Color.White, Settings.backcolor)
                 Answer(Sub(f) TypeColour(f, "128"))
                 Notepad.BackColourToolStripMenuItem.PerformClick()
                 Assert.Equal(Color.FromArgb(128, 0, 0).ToArgb(), Notepad.TextBox1.BackColor.ToArgb())
                 Assert.Equal(Color.FromArgb(128, 0, 0).ToArgb(), Settings.backcolor.ToArgb())
+                Answer("Cancel")
+                Notepad.FontColourToolStripMenuItem.PerformClick()
+                Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), Notepad.TextBox1.ForeColor.ToArgb())
             End Sub)
     End Sub
 

@@ -3,7 +3,7 @@
    reported as done (0). */
 #include <stdio.h>
 
-long long mciSendStringA(const char *command, char *returnString, long long returnLength, long long hwnd)
+unsigned int mciSendStringA(const char *command, char *returnString, unsigned int returnLength, void *hwnd)
 {
     fprintf(stderr, "mciSendString: %s\n", command);
     return 0;
