@@ -4,20 +4,20 @@ Public Class Find
                             ByVal e As System.EventArgs) _
                             Handles fnd.Click
 
-        Dim Pound As System.Windows.Forms.RichTextBoxFinds = _
+        Dim Options As System.Windows.Forms.RichTextBoxFinds = _
             RichTextBoxFinds.None
         If ck1.Checked Then
-            Pound = Pound Or _
+            Options = Options Or _
                 RichTextBoxFinds.MatchCase
         End If
 
         If ck2.Checked Then
-            Pound = Pound Or RichTextBoxFinds.WholeWord
+            Options = Options Or RichTextBoxFinds.WholeWord
         End If
 
         ' Find returns -1 when nothing matches at or after PlaceHolder. A match is selected, which
         ' Replace relies on (Mono's Find does not select it itself).
-        Dim Found As Integer = mynotepad.TextBox1.Find(tb1.Text, PlaceHolder, Pound)
+        Dim Found As Integer = mynotepad.TextBox1.Find(tb1.Text, PlaceHolder, Options)
         mynotepad.Focus()
         If Found >= 0 Then mynotepad.TextBox1.Select(Found, tb1.Text.Length)
         If Found < 0 Then
@@ -55,7 +55,7 @@ Public Class Find
         fnd.PerformClick()
     End Sub
 
-    Private Sub frmFind_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Find_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The first Find starts at the caret, so earlier text is skipped until the search
         ' restarts.
         Me.PlaceHolder = mynotepad.TextBox1.SelectionStart
@@ -63,17 +63,17 @@ Public Class Find
 
     Private Sub repall_Click(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) Handles repall.Click
-        Dim Pound As System.Windows.Forms.RichTextBoxFinds = RichTextBoxFinds.None
+        Dim Options As System.Windows.Forms.RichTextBoxFinds = RichTextBoxFinds.None
         If ck1.Checked Then
-            Pound = Pound Or RichTextBoxFinds.MatchCase
+            Options = Options Or RichTextBoxFinds.MatchCase
         End If
         If ck2.Checked Then
-            Pound = Pound Or RichTextBoxFinds.WholeWord
+            Options = Options Or RichTextBoxFinds.WholeWord
         End If
         ' Replace all always scans from the top, whatever the caret position.
         PlaceHolder = 0
         While True
-            Dim Found As Integer = mynotepad.TextBox1.Find(tb1.Text, PlaceHolder, Pound)
+            Dim Found As Integer = mynotepad.TextBox1.Find(tb1.Text, PlaceHolder, Options)
             If Found < 0 Then
                 Exit Sub
             End If
