@@ -110,10 +110,10 @@ Partial Public Class mynotepad
 
         ' The note file name joins the month and the two-digit day of the calendar's selected date,
         ' e.g. March 5 gives "305.txt", looked up relative to the working directory.
-        Dim hah As DateTime = Calendar.MonthCalendar1.SelectionRange.Start
-        Dim read As String = hah.Month.ToString + Calendar.MonthCalendar1.SelectionRange.Start.Day.ToString("00")
+        Dim noteDate As DateTime = Calendar.MonthCalendar1.SelectionRange.Start
+        Dim noteName As String = noteDate.Month.ToString + noteDate.Day.ToString("00")
         ' The notes calendar opens at startup only when a note file exists for the selected date.
-        If Date.Today = Calendar.MonthCalendar1.TodayDate And File.Exists(read + ".txt") Then
+        If Date.Today = Calendar.MonthCalendar1.TodayDate And File.Exists(noteName + ".txt") Then
             Calendar.ShowDialog()
         End If
 
@@ -127,7 +127,7 @@ Partial Public Class mynotepad
                 ' quotes becomes C:\my notes.txt.
                 flname = Replace(flname, Chr(34), "")
                 Dim reader As StreamReader
-                reader = New StreamReader(flname.ToString())
+                reader = New StreamReader(flname)
                 TextBox1.Text = reader.ReadToEnd()
                 reader.Close()
                 ' The loaded text becomes the baseline, so a file that was just opened does not
