@@ -8,9 +8,7 @@ Partial Public Class mynotepad
 
             Dim result As MsgBoxResult
 
-            ' OkCancel (1) plus AbortRetryIgnore (2) gives 3, the YesNoCancel button set, which is
-            ' why the branches below test Yes, No and Cancel.
-            result = MsgBox("Do you want to save Changes done in Advance Notepad?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore, "Advanced Notepad")
+            result = MsgBox("Do you want to save Changes done in Advance Notepad?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Advanced Notepad")
 
             ' Yes saves first and then starts the new document; No discards the text; Cancel
             ' leaves the document untouched.
@@ -60,7 +58,7 @@ Partial Public Class mynotepad
         ' are unsaved changes.
         If TextBox1.Text <> My.Settings.laststring Then
 
-            result = MsgBox("Do you like to save changes done before closing advance notepad?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore, "Advanced Notepad")
+            result = MsgBox("Do you like to save changes done before closing advance notepad?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Advanced Notepad")
 
             If result = MsgBoxResult.Yes Then
                 'A tag to save the file
@@ -179,7 +177,7 @@ Partial Public Class mynotepad
     Private Sub MExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MExit.Click
         Dim result As MsgBoxResult
         If TextBox1.Text <> My.Settings.laststring Then
-            result = MsgBox("Do you like to save changes done before closing advance notepad?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore, "Advanced Notepad")
+            result = MsgBox("Do you like to save changes done before closing advance notepad?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Advanced Notepad")
 
             If result = MsgBoxResult.Yes Then
                 'A tag to save the file
