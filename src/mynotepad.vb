@@ -194,7 +194,7 @@ Partial Public Class mynotepad
 
             End If
         Else
-            Me.close()
+            Me.Close()
         End If
 
     End Sub
