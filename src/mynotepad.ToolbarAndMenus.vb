@@ -304,11 +304,11 @@ Partial Public Class mynotepad
         ' RichTextBox accepts a zoom factor only between 1/64 (about 0.0156) and 64, so a step that
         ' would land at or below 0.0157 snaps to 0.0158 instead. For example, 0.06 minus 0.05 gives
         ' 0.01, so the zoom becomes 0.0158 rather than an out-of-range value.
-        If TextBox1.ZoomFactor <= (0.0157) Or TextBox1.ZoomFactor - (0.05) <= (0.0157) Then
+        If TextBox1.ZoomFactor <= 0.0157 Or TextBox1.ZoomFactor - 0.05 <= 0.0157 Then
             MsgBox("Sorry, But the Minimum amount of Zoom out reached. (0.0157 approx)", MsgBoxStyle.Exclamation, "Zoom Out Text - Advance Notepad")
-            TextBox1.ZoomFactor = (0.0158)
+            TextBox1.ZoomFactor = 0.0158
         Else
-            TextBox1.ZoomFactor = TextBox1.ZoomFactor - (0.05)
+            TextBox1.ZoomFactor = TextBox1.ZoomFactor - 0.05
         End If
 
     End Sub
@@ -316,15 +316,15 @@ Partial Public Class mynotepad
     Private Sub ZoomInToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ZoomInToolStripMenuItem.Click
         ' A step that would reach 64 or more is refused and the zoom stays where it was. For
         ' example, at 63.97, adding 0.05 gives 64.02, so nothing changes.
-        If TextBox1.ZoomFactor >= ("64") Or TextBox1.ZoomFactor + (0.05) >= ("64") Then
+        If TextBox1.ZoomFactor >= 64 Or TextBox1.ZoomFactor + 0.05 >= 64 Then
             MsgBox("Sorry, But the Maximum amount of Zoom In reached. (64.00 approx)", MsgBoxStyle.Exclamation, "Zoom In Text - Advance Notepad")
         Else
-            TextBox1.ZoomFactor = TextBox1.ZoomFactor + (0.05)
+            TextBox1.ZoomFactor = TextBox1.ZoomFactor + 0.05
         End If
     End Sub
 
     Private Sub DefaultZoomToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DefaultZoomToolStripMenuItem.Click
-        TextBox1.ZoomFactor = ("1")
+        TextBox1.ZoomFactor = 1
     End Sub
 
     Private Sub FormatToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatToolStripMenuItem.Click

@@ -379,9 +379,9 @@ Partial Public Class mynotepad
 
     'Default zoom availability
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The string "1" is converted to the Single value 1.0, which is 100 percent zoom. Default
-        ' Zoom is enabled only while the text is zoomed in or out.
-        If TextBox1.ZoomFactor = "1" Then
+        ' A zoom factor of 1 is 100 percent. Default Zoom is enabled only while the text is zoomed
+        ' in or out.
+        If TextBox1.ZoomFactor = 1 Then
             DefaultZoomToolStripMenuItem.Enabled = False
         Else
             DefaultZoomToolStripMenuItem.Enabled = True
