@@ -225,13 +225,13 @@ Partial Public Class mynotepad
     ''' stale.
     ''' </summary>
     Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Dim LineCount As Integer
+        Dim CaretColumn As Integer
         ' This is the number of characters from the start of the caret's line to the caret. For
         ' "ab", a line break and "cd", with the caret after the "c", it is 4 minus 3, which is 1.
-        LineCount = TextBox1.SelectionStart - TextBox1.GetFirstCharIndexOfCurrentLine
+        CaretColumn = TextBox1.SelectionStart - TextBox1.GetFirstCharIndexOfCurrentLine
         ' Lines is empty for empty text, so a blank document shows "Ln: 0".
         line.Text = ("Ln: " & TextBox1.Lines.Length)
-        column.Text = ("Col: " & LineCount)
+        column.Text = ("Col: " & CaretColumn)
         Tchr.Text = ("Chr: " & TextBox1.TextLength)
     End Sub
 
