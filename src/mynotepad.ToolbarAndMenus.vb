@@ -172,7 +172,7 @@ Partial Public Class mynotepad
         TextBox1.SelectedText = TextBox1.SelectedText.ToLower()
     End Sub
 
-    Private Sub UpperCase_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpperCase.Click
+    Private Sub UpperCase_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpperCase.Click
         TextBox1.SelectedText = TextBox1.SelectedText.ToUpper()
     End Sub
 
@@ -189,7 +189,7 @@ Partial Public Class mynotepad
     End Sub
 
     Private Sub ToolStripButton17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
-        UpperCase_Click_1(sender, e)
+        UpperCase_Click(sender, e)
     End Sub
 
     Private Sub ToolStripButton16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
@@ -224,7 +224,7 @@ Partial Public Class mynotepad
     ''' Counts refresh only when the text changes, so moving the caret without typing leaves them
     ''' stale.
     ''' </summary>
-    Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Dim CaretColumn As Integer
         ' This is the number of characters from the start of the caret's line to the caret. For
         ' "ab", a line break and "cd", with the caret after the "c", it is 4 minus 3, which is 1.
