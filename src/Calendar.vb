@@ -1,8 +1,8 @@
 Public Class Calendar
 
-    'The note of a date lives in the file that mynotepad's Load looks for: the month and the
-    'two-digit day, e.g. March 5 gives "305.txt", in the working directory.
-    Private Function NoteFile() As String
+    'The note of the selected date lives in this file, which mynotepad's Load also looks for: the
+    'month and the two-digit day, e.g. March 5 gives "305.txt", in the working directory.
+    Friend Function NoteFile() As String
         Dim day As DateTime = MonthCalendar1.SelectionRange.Start
         Return day.Month.ToString + day.Day.ToString("00") + ".txt"
     End Function

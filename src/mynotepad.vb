@@ -106,12 +106,8 @@ Partial Public Class mynotepad
         TextBox1.BackColor = My.Settings.backcolor
         path.Visible = True
 
-        ' The note file name joins the month and the two-digit day of the calendar's selected date,
-        ' e.g. March 5 gives "305.txt", looked up relative to the working directory.
-        Dim noteDate As DateTime = Calendar.MonthCalendar1.SelectionRange.Start
-        Dim noteName As String = noteDate.Month.ToString + noteDate.Day.ToString("00")
         ' The notes calendar opens at startup only when a note file exists for the selected date.
-        If Date.Today = Calendar.MonthCalendar1.TodayDate And File.Exists(noteName + ".txt") Then
+        If Date.Today = Calendar.MonthCalendar1.TodayDate And File.Exists(Calendar.NoteFile()) Then
             Calendar.ShowDialog()
         End If
 
